@@ -23,6 +23,11 @@ Public MustInherit Class FormTest
         Return menu
     End Function
 
+    ' The names and records that the menu shows.
+    Protected Shared Function Records(menu As Mainmenu) As String()
+        Return {menu.score_n.Text, menu.score_s.Text, menu.time_n.Text, menu.time_s.Text}
+    End Function
+
     ' Clicks a menu button and returns the game window it opened.
     Protected Shared Function OpenGame(Of T As Form)(button As Button) As T
         button.PerformClick()

@@ -3,7 +3,7 @@ Public Class GameTests
 
     Private Shared Function RecordsAfterButton2(menu As Mainmenu) As String()
         menu.Button2.PerformClick()
-        Return {menu.score_n.Text, menu.score_s.Text, menu.time_n.Text, menu.time_s.Text}
+        Return Records(menu)
     End Function
 
     ' Plays Score Attack from the menu with the given clicks; returns the dialogs at its end.

@@ -1,10 +1,6 @@
 Public Class MenuTests
     Inherits FormTest
 
-    Private Shared Function Records(menu As Mainmenu) As String()
-        Return {menu.score_n.Text, menu.score_s.Text, menu.time_n.Text, menu.time_s.Text}
-    End Function
-
     <Fact>
     Public Sub ShowsTheRecordsOfScoreDat()
         SaveScores("12,""Aki"",3456,""Ben"",")
