@@ -1,6 +1,6 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-' Each test runs in a folder of its own, which the program takes as the one holding score.dat,
+' Each test starts in an emptied folder, which the program takes as the one holding score.dat,
 ' and closes the forms it opened.
 Public MustInherit Class FormTest
     Implements IDisposable
