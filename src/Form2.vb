@@ -17,7 +17,7 @@ Public Class Form2
     Dim shs As Integer
     Dim shn As String
     Dim ths As Integer
-    Dim thn As String
+    Dim thn As String = ""
     Dim time As Integer
     Dim score As Integer
     Dim timep As Integer

@@ -18,7 +18,7 @@ Partial Public Class Form3
     ''' shs and shn are only read from the file and written back.
     ''' </summary>
     Private shs As Int32
-    Private shn As String
+    Private shn As String = ""
     Private ths As Int32
     Private thn As String
     'タイムアタックのメソッド
@@ -80,7 +80,8 @@ Partial Public Class Form3
         If clicks = 0 Then
             Timer1.Enabled = False
             MsgBox("終了！")
-            If score < ths Then
+            ' A stored time of 0 means no record yet: no file, or one that Score Attack wrote first.
+            If score < ths Or ths = 0 Then
                 ths = score
                 thn = InputBox("ハイスコアです！お名前をどうぞ！", , "名無し")
                 kakidashi()

@@ -53,13 +53,18 @@ Public Class GameTests
     End Sub
 
     <Fact>
-    Public Sub TimeAttackFirstGameOnTheShippedScoreDatKeepsItsTime()
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "score.dat"), "score.dat")
+    Public Sub ScoreAttackFirstGameWithNoScoreDatWritesEveryField()
+        Assert.Equal(2, PlayScoreAttack(ShowMenu(), 6, "Taro"))
+        Assert.Equal("6,""Taro"",0,"""",", File.ReadAllText("score.dat"))
+    End Sub
+
+    <Fact>
+    Public Sub TimeAttackFirstGameWithNoScoreDatKeepsItsTime()
         Dim menu = ShowMenu()
         Assert.Equal(2, PlayTimeAttack(menu, 7, "Taro"))
         Dim game = Application.OpenForms.OfType(Of Form3)().Single()
         Assert.Equal({"Taro", "7", "500"}, {game.hn.Text, game.hs.Text, game.cn.Text})
-        Assert.Equal({"名無し", "0", "Taro", "7"}, RecordsAfterButton2(menu))
+        Assert.Equal({"", "0", "Taro", "7"}, RecordsAfterButton2(menu))
     End Sub
 
     <Fact>
