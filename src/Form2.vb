@@ -10,7 +10,7 @@ Public Class Form2
 
     End Sub
 
-    Private Sub ProgressBar1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tp.Click
+    Private Sub tp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tp.Click
 
 
     End Sub
@@ -55,7 +55,7 @@ Public Class Form2
         FileClose(fno)
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clickhere.Click
+    Private Sub clickhere_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clickhere.Click
         score += 1
         scores.Text = CStr(score)
         ' Moves focus off clickhere so that Enter presses Button1, which only shows a warning,

@@ -10,7 +10,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub ProgressBar1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cp.Click
+    Private Sub cp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cp.Click
 
     End Sub
 
@@ -68,7 +68,7 @@ Partial Public Class Form3
     Private clicks As Int32
     Private score As Int32
     Private clicksp As Int32
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clickhere.Click
+    Private Sub clickhere_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clickhere.Click
         clicks -= 1
         cn.Text = clicks
         clicksp -= 1

@@ -42,7 +42,7 @@ Partial Public Class Mainmenu
     Dim shn As String
     Dim ths As Integer
     Dim thn As String
-    Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles scoreat.Click
+    Private Sub scoreat_Click(sender As System.Object, e As System.EventArgs) Handles scoreat.Click
         Dim Form2 As New Form2
         Form2.Visible = True
     End Sub
