@@ -32,7 +32,7 @@ Partial Public Class Form3
         cn.Text = "500"
         cp.Value = 10
     End Sub
-    Private Sub Form2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         yomikomi()
         reset()
